@@ -53,9 +53,9 @@ Public Class Polka_2_Bonus
             Process.Start("www.leekspin.com")
             Process.Start("www.leekspin.com")
             Process.Start("www.leekspin.com")
+            Process.Start("www.leekspin.com")
             ' End stops the application at once without closing the form normally. The browsers
             ' started above are separate processes and keep running.
-            Process.Start("www.leekspin.com")
             End
         Else
             ' Text made only of spaces is not empty, so it gets the wrong-password message.
